@@ -80,6 +80,31 @@ Public Class MainForm
 
 #End Region
 
+#Region " MainForm buttons "
+
+    '#########################################
+    'Open the screens; the back buttons of BackupForm and RestoreForm show this form again
+    '#########################################
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Hide()
+        BackupForm.Show()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Hide()
+        RestoreForm.Show()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        GExpForm.Show()
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Form3.Show()
+    End Sub
+
+#End Region
+
 #Region " General form functions "
 
     ''----------------------------------------------------------------------------
