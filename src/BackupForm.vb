@@ -70,10 +70,10 @@ Public Class BackupForm
         Else
             Label4.Text = "아직 구성되지 않았습니다."
             Panel2.Enabled = False
-            ' Without srcB the batch button is disabled and set to full height; the srcC and srcD
+            ' Without srcB the batch button is disabled and kept one row tall; the srcC and srcD
             ' blocks can still change its height.
             Button5.Enabled = False
-            Button5.Size = New Size(80, 338)
+            Button5.Size = New Size(80, 80)
         End If
         If File.Exists(_GARSDir + "\Config\Settings\srcC.txt") = True Then
             Panel3.Enabled = True
@@ -122,21 +122,21 @@ Public Class BackupForm
             ' A single ">" creates or truncates ConGOC.cmd, so this write must stay first; every
             ' later line appends with ">>". Wait is True so each write finishes before the next
             ' one opens the file.
-            Shell("cmd /c echo rem EvreNix Ghost Automated Recovery System - OneClick Configuration> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo rem OneClick Boot Mode>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem EvreNix Ghost Automated Recovery System - OneClick Configuration> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem OneClick Boot Mode>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
             ' No space before ">>" so the variable gets no trailing space. ModeOC pairs the
             ' installation number with B, the backup mode from the header line above; Button5
             ' writes AB for all installations.
-            Shell("cmd /c echo set ModeOC=1B>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
+            Shell("cmd /c echo set ModeOC=1B>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
 
             System.Threading.Thread.Sleep(100)
 
             ' False converts to AppWinStyle 0, which is Hide, and the call does not wait.
             ' %GARSDir% is expanded by cmd from the same environment variable read at load.
-            Shell("cmd /c %GARSDir%\System\ReBoot.cmd", False)
+            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", False)
 
             End
 
@@ -151,16 +151,16 @@ Public Class BackupForm
         response = MsgBox(msg, style, title)
         If response = MsgBoxResult.Ok Then
 
-            Shell("cmd /c echo rem EvreNix Ghost Automated Recovery System - OneClick Configuration> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo rem OneClick Boot Mode>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo set ModeOC=2B>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem EvreNix Ghost Automated Recovery System - OneClick Configuration> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem OneClick Boot Mode>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo set ModeOC=2B>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
 
             System.Threading.Thread.Sleep(100)
 
-            Shell("cmd /c %GARSDir%\System\ReBoot.cmd", False)
+            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", False)
 
             End
 
@@ -175,16 +175,16 @@ Public Class BackupForm
         response = MsgBox(msg, style, title)
         If response = MsgBoxResult.Ok Then
 
-            Shell("cmd /c echo rem EvreNix Ghost Automated Recovery System - OneClick Configuration> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo rem OneClick Boot Mode>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo set ModeOC=3B>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem EvreNix Ghost Automated Recovery System - OneClick Configuration> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem OneClick Boot Mode>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo set ModeOC=3B>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
 
             System.Threading.Thread.Sleep(100)
 
-            Shell("cmd /c %GARSDir%\System\ReBoot.cmd", False)
+            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", False)
 
             End
 
@@ -199,16 +199,16 @@ Public Class BackupForm
         response = MsgBox(msg, style, title)
         If response = MsgBoxResult.Ok Then
 
-            Shell("cmd /c echo rem EvreNix Ghost Automated Recovery System - OneClick Configuration> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo rem OneClick Boot Mode>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo set ModeOC=4B>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem EvreNix Ghost Automated Recovery System - OneClick Configuration> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem OneClick Boot Mode>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo set ModeOC=4B>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
 
             System.Threading.Thread.Sleep(100)
 
-            Shell("cmd /c %GARSDir%\System\ReBoot.cmd", False)
+            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", False)
 
             End
 
@@ -223,16 +223,16 @@ Public Class BackupForm
         response = MsgBox(msg, style, title)
         If response = MsgBoxResult.Ok Then
 
-            Shell("cmd /c echo rem EvreNix Ghost Automated Recovery System - OneClick Configuration> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo rem OneClick Boot Mode>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo set ModeOC=AB>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem EvreNix Ghost Automated Recovery System - OneClick Configuration> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem OneClick Boot Mode>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo set ModeOC=AB>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
 
             System.Threading.Thread.Sleep(100)
 
-            Shell("cmd /c %GARSDir%\System\ReBoot.cmd", False)
+            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", False)
 
             End
 

@@ -66,31 +66,31 @@ Public Class Form3
 
             ' The single ">" creates or truncates PID_Win.txt, so this step must stay first; every
             ' later write appends with ">>".
-            Shell("cmd /c %GARSDir%\Command\omnifs32.exe info | findstr Volume > %GARSDir%\Config\Settings\PID_Win.txt", AppWinStyle.Hide, True)
+            Shell("cmd /c """"%GARSDir%\Command\omnifs32.exe"" info | findstr Volume > ""%GARSDir%\Config\Settings\PID_Win.txt""""", AppWinStyle.Hide, True)
             ' These echo lines add blank separator lines between the volume list and the disk
             ' list.
-            Shell("cmd /c echo. >> %GARSDir%\Config\Settings\PID_Win.txt", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\Settings\PID_Win.txt", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\Settings\PID_Win.txt", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\Settings\PID_Win.txt""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\Settings\PID_Win.txt""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\Settings\PID_Win.txt""", AppWinStyle.Hide, True)
 
-            Shell("cmd /c %GARSDir%\Command\omnifs32.exe info | findstr Disk: >> %GARSDir%\Config\Settings\PID_Win.txt", AppWinStyle.Hide, True)
+            Shell("cmd /c """"%GARSDir%\Command\omnifs32.exe"" info | findstr Disk: >> ""%GARSDir%\Config\Settings\PID_Win.txt""""", AppWinStyle.Hide, True)
 
             Threading.Thread.Sleep(100)
             ' The single ">" rebuilds ConGOC.cmd from scratch on every run, so only the lines
             ' echoed here remain in it.
-            Shell("cmd /c echo rem PowerWindows Ghost Automated Recovery System - OneClick Configuration> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo rem OneClick Boot Mode>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem PowerWindows Ghost Automated Recovery System - OneClick Configuration> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem OneClick Boot Mode>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
             ' No space before ">>", because cmd would keep it in the value and ModeOC would become
             ' "T " instead of "T".
-            Shell("cmd /c echo set ModeOC=T>> %GARSDir%\Config\ConGOC.cmd", AppWinStyle.Hide, True)
+            Shell("cmd /c echo set ModeOC=T>> ""%GARSDir%\Config\ConGOC.cmd""", AppWinStyle.Hide, True)
             Threading.Thread.Sleep(100)
 
             ' The restart is not awaited, and End then stops the process at once without running
             ' the form closing events.
-            Shell("cmd /c %GARSDir%\System\ReBoot.cmd", AppWinStyle.Hide, False)
+            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", AppWinStyle.Hide, False)
 
             End
         End If

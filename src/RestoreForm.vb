@@ -75,7 +75,7 @@ Public Class RestoreForm
             Panel2.Enabled = False
             ' Without srcB.txt, batch restore is disabled whatever srcC or srcD hold.
             Button5.Enabled = False
-            Button5.Size = New System.Drawing.Size(80, 338)
+            Button5.Size = New System.Drawing.Size(80, 80)
         End If
 
         If File.Exists(_GARSDir & "\Config\Settings\srcC.txt") Then
@@ -125,18 +125,18 @@ Public Class RestoreForm
                 ' write uses ">>" to append. It must stay first, or the script keeps lines from an
                 ' earlier run. Each Shell call waits for cmd to finish, so the lines land in
                 ' order.
-                Shell("cmd /c echo rem PowerWindows Ghost Automated Recovery System - OneClick Configuration> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo rem OneClick Boot Mode>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
+                Shell("cmd /c echo rem PowerWindows Ghost Automated Recovery System - OneClick Configuration> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo rem OneClick Boot Mode>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
                 ' The boot script gets ModeOC. Its value here is the slot number followed by R,
                 ' the Restore Boot letter from the legend written two lines above.
-                Shell("cmd /c echo set ModeOC=1R>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
+                Shell("cmd /c echo set ModeOC=1R>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
                 System.Threading.Thread.Sleep(100)
                 ' ReBoot.cmd is started without waiting, and End then stops this process at once,
                 ' so nothing after this point runs.
-                Shell("cmd /c %GARSDir%\System\ReBoot.cmd", vbHide)
+                Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", vbHide)
                 End
             End If
         Else
@@ -156,14 +156,14 @@ Public Class RestoreForm
             style = MsgBoxStyle.OkCancel + MsgBoxStyle.Information
             response = MsgBox(msg, style, title)
             If response = MsgBoxResult.Ok Then
-                Shell("cmd /c echo rem PowerWindows Ghost Automated Recovery System - OneClick Configuration> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo rem OneClick Boot Mode>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo set ModeOC=2R>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
+                Shell("cmd /c echo rem PowerWindows Ghost Automated Recovery System - OneClick Configuration> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo rem OneClick Boot Mode>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo set ModeOC=2R>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
                 System.Threading.Thread.Sleep(100)
-                Shell("cmd /c %GARSDir%\System\ReBoot.cmd", vbHide)
+                Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", vbHide)
                 End
             End If
         Else
@@ -182,14 +182,14 @@ Public Class RestoreForm
             style = MsgBoxStyle.OkCancel + MsgBoxStyle.Information
             response = MsgBox(msg, style, title)
             If response = MsgBoxResult.Ok Then
-                Shell("cmd /c echo rem PowerWindows Ghost Automated Recovery System - OneClick Configuration> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo rem OneClick Boot Mode>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo set ModeOC=3R>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
+                Shell("cmd /c echo rem PowerWindows Ghost Automated Recovery System - OneClick Configuration> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo rem OneClick Boot Mode>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo set ModeOC=3R>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
                 System.Threading.Thread.Sleep(100)
-                Shell("cmd /c %GARSDir%\System\ReBoot.cmd", vbHide)
+                Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", vbHide)
                 End
             End If
         Else
@@ -208,14 +208,14 @@ Public Class RestoreForm
             style = MsgBoxStyle.OkCancel + MsgBoxStyle.Information
             response = MsgBox(msg, style, title)
             If response = MsgBoxResult.Ok Then
-                Shell("cmd /c echo rem PowerWindows Ghost Automated Recovery System - OneClick Configuration> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo rem OneClick Boot Mode>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-                Shell("cmd /c echo set ModeOC=4R>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
+                Shell("cmd /c echo rem PowerWindows Ghost Automated Recovery System - OneClick Configuration> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo rem OneClick Boot Mode>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+                Shell("cmd /c echo set ModeOC=4R>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
                 System.Threading.Thread.Sleep(100)
-                Shell("cmd /c %GARSDir%\System\ReBoot.cmd", vbHide)
+                Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", vbHide)
                 End
             End If
         Else
@@ -236,14 +236,14 @@ Public Class RestoreForm
         style = MsgBoxStyle.OkCancel + MsgBoxStyle.Information
         response = MsgBox(msg, style, title)
         If response = MsgBoxResult.Ok Then
-            Shell("cmd /c echo rem PowerWindows Ghost Automated Recovery System - OneClick Configuration> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-            Shell("cmd /c echo rem OneClick Boot Mode>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-            Shell("cmd /c echo. >> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
-            Shell("cmd /c echo set ModeOC=AR>> %GARSDir%\Config\ConGOC.cmd", vbHide, True)
+            Shell("cmd /c echo rem PowerWindows Ghost Automated Recovery System - OneClick Configuration> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+            Shell("cmd /c echo rem OneClick Boot Mode>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+            Shell("cmd /c echo rem G = GARS Boot     M = Menu Boot     B = Backup Boot     R = Restore Boot>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+            Shell("cmd /c echo. >> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
+            Shell("cmd /c echo set ModeOC=AR>> ""%GARSDir%\Config\ConGOC.cmd""", vbHide, True)
             System.Threading.Thread.Sleep(100)
-            Shell("cmd /c %GARSDir%\System\ReBoot.cmd", vbHide)
+            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", vbHide)
             End
         End If
     End Sub
