@@ -100,7 +100,7 @@ Public Class MainForm
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Form3.Show()
+        PIDTestForm.Show()
     End Sub
 
 #End Region

@@ -40,7 +40,7 @@ Public Class ScreenTests
         Assert.True(explorer.IsDisposed)
 
         main.Button4.PerformClick()
-        Dim pid = Forms.Form3
+        Dim pid = Forms.PIDTestForm
         Assert.True(pid.Visible AndAlso main.Visible)
         pid.Button2.PerformClick()
         Assert.True(pid.IsDisposed)
@@ -129,7 +129,7 @@ Public Class ScreenTests
     Public Sub PidScreenShowsTestedListsAndAsksForRetest()
         Make("Config\Settings\PID_Win.txt", "Disk: 1", "Volume C")
         Make("Config\Settings\PID_Pe.txt", "Disk: 0")
-        Dim pid = Forms.Form3
+        Dim pid = Forms.PIDTestForm
         pid.Show()
         Assert.Equal("Disk: 1" & vbCrLf & "Volume C" & vbCrLf, pid.TextBox1.Text)
         Assert.Equal("Disk: 0" & vbCrLf, pid.TextBox2.Text)
@@ -139,7 +139,7 @@ Public Class ScreenTests
     <Fact>
     Public Sub PidScreenWithoutPeListAsksForTest()
         Make("Config\Settings\PID_Win.txt", "Disk: 1")
-        Dim pid = Forms.Form3
+        Dim pid = Forms.PIDTestForm
         pid.Show()
         Assert.True(pid.TextBox1.Enabled)
         Assert.False(pid.TextBox2.Enabled)

@@ -1,5 +1,5 @@
 Imports System.IO
-Public Class Form3
+Public Class PIDTestForm
     Public Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (ByVal lpszName As String, ByVal hModule As Integer, ByVal dwFlags As Integer) As Integer
     Dim msg As String 'Prompt in message box
     Dim title As String 'Title of message box 
@@ -12,7 +12,7 @@ Public Class Form3
     Private Shared SND_ASYNC As Integer = &H1 '/* 비동기식 사운드 */ 
     Private Shared SND_MEMORY As Integer = &H4 '/* 정적 메모리에서 사운드 재생 */
 
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PIDTestForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         _GARSDir = Environ("GARSDir")
 
         TextBox1.Text = ""
