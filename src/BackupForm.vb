@@ -134,9 +134,9 @@ Public Class BackupForm
 
             System.Threading.Thread.Sleep(100)
 
-            ' False converts to AppWinStyle 0, which is Hide, and the call does not wait.
+            ' The call does not wait.
             ' %GARSDir% is expanded by cmd from the same environment variable read at load.
-            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", False)
+            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", AppWinStyle.Hide)
 
             End
 
@@ -160,7 +160,7 @@ Public Class BackupForm
 
             System.Threading.Thread.Sleep(100)
 
-            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", False)
+            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", AppWinStyle.Hide)
 
             End
 
@@ -184,7 +184,7 @@ Public Class BackupForm
 
             System.Threading.Thread.Sleep(100)
 
-            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", False)
+            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", AppWinStyle.Hide)
 
             End
 
@@ -208,7 +208,7 @@ Public Class BackupForm
 
             System.Threading.Thread.Sleep(100)
 
-            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", False)
+            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", AppWinStyle.Hide)
 
             End
 
@@ -232,7 +232,7 @@ Public Class BackupForm
 
             System.Threading.Thread.Sleep(100)
 
-            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", False)
+            Shell("cmd /c """"%GARSDir%\System\ReBoot.cmd""""", AppWinStyle.Hide)
 
             End
 
