@@ -241,11 +241,8 @@ Public Class BackupForm
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Dim SoundFile As String
-
-        SoundFile = _GARSDir + "\System\Sound\Sound4.wav"
         ' SND_ASYNC returns at once, so the sound can keep playing while this form closes.
-        PlaySound(SoundFile, 1, SND_ASYNC)
+        PlaySound(_GARSDir + "\System\Sound\Sound4.wav", 1, SND_ASYNC)
 
         ' MainForm is shown through its default instance after this form is closed.
         Me.Close()

@@ -97,9 +97,8 @@ Public Class PIDTestForm
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim SkinFile As String = _GARSDir & "\System\Sound\Sound4.wav"
         ' SND_ASYNC returns at once, so the sound keeps playing while the form closes.
-        PlaySound(SkinFile, 1, SND_ASYNC)
+        PlaySound(_GARSDir & "\System\Sound\Sound4.wav", 1, SND_ASYNC)
         Me.Close()
     End Sub
 End Class

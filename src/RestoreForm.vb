@@ -140,9 +140,8 @@ Public Class RestoreForm
                 End
             End If
         Else
-            Dim xSound As String
             ' Playback is asynchronous, so NotFoundForm opens without waiting for the sound.
-            xSound = _GARSDir + "\System\Sound\Sound6.wav" : PlaySound(xSound, 1, SND_ASYNC)
+            PlaySound(_GARSDir + "\System\Sound\Sound6.wav", 1, SND_ASYNC)
             NotFoundForm.Show()
         End If
     End Sub
@@ -167,8 +166,7 @@ Public Class RestoreForm
                 End
             End If
         Else
-            Dim xSound As String
-            xSound = _GARSDir + "\System\Sound\Sound6.wav" : PlaySound(xSound, 1, SND_ASYNC)
+            PlaySound(_GARSDir + "\System\Sound\Sound6.wav", 1, SND_ASYNC)
             NotFoundForm.Show()
         End If
     End Sub
@@ -193,8 +191,7 @@ Public Class RestoreForm
                 End
             End If
         Else
-            Dim xSound As String
-            xSound = _GARSDir + "\System\Sound\Sound6.wav" : PlaySound(xSound, 1, SND_ASYNC)
+            PlaySound(_GARSDir + "\System\Sound\Sound6.wav", 1, SND_ASYNC)
             NotFoundForm.Show()
         End If
     End Sub
@@ -219,8 +216,7 @@ Public Class RestoreForm
                 End
             End If
         Else
-            Dim xSound As String
-            xSound = _GARSDir + "\System\Sound\Sound6.wav" : PlaySound(xSound, 1, SND_ASYNC)
+            PlaySound(_GARSDir + "\System\Sound\Sound6.wav", 1, SND_ASYNC)
             NotFoundForm.Show()
         End If
     End Sub
@@ -251,10 +247,9 @@ Public Class RestoreForm
 
 #Region "Button6"
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Dim xSound As String
         ' The sound plays asynchronously, so the form closes and MainForm appears without waiting
         ' for it to finish.
-        xSound = _GARSDir + "\System\Sound\Sound4.wav" : PlaySound(xSound, 1, SND_ASYNC)
+        PlaySound(_GARSDir + "\System\Sound\Sound4.wav", 1, SND_ASYNC)
         Close()
         MainForm.Show()
     End Sub
